@@ -1,0 +1,186 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Friend NotInheritable Class RebateForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If components IsNot Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Public ToolTipHint As System.Windows.Forms.ToolTip
+    Public WithEvents TxtCY910_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_1 As System.Windows.Forms.TextBox
+    Public WithEvents cmdClose As System.Windows.Forms.Button
+    Public WithEvents Frame4 As System.Windows.Forms.GroupBox
+    Public WithEvents TxtFY0708_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_15 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_13 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_14 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_15 As System.Windows.Forms.TextBox
+    Public WithEvents _LabDescTax_13 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_14 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_15 As System.Windows.Forms.Label
+    Public WithEvents Frame5 As System.Windows.Forms.GroupBox
+    Public WithEvents TxtCY910_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtRebate_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtTotal_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0607_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_12 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_9 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_7 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_6 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_5 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0708_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_11 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_10 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_8 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0809_4 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0405_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtFY0506_0 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_3 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_2 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_1 As System.Windows.Forms.TextBox
+    Public WithEvents TxtCY910_0 As System.Windows.Forms.TextBox
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Public WithEvents Label26 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_12 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_11 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_10 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_9 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_8 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_7 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_6 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_5 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_4 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_3 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_2 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_1 As System.Windows.Forms.Label
+    Public WithEvents _LabDescTax_0 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Frame3 As System.Windows.Forms.GroupBox
+    Public WithEvents OptSrCitizen As System.Windows.Forms.RadioButton
+    Public WithEvents OptFemale As System.Windows.Forms.RadioButton
+    Public WithEvents OptMale As System.Windows.Forms.RadioButton
+    Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents btn_ExprtExcell As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+End Class
