@@ -168,10 +168,227 @@ Partial Class RebateReportForm
 
     ''' <summary>
     ''' Called from the load handler with "M" for the month view and the report connection name,
-    ''' before the per-department table is read.
+    ''' before the per-department table is read, and by the radio buttons for one year row. Clears
+    ''' the cells of the rows it fills, all rows or only pRow, and writes each figure of kind pKind
+    ''' into the cell of its row and column.
     ''' </summary>
-    Private Sub ShowData(ByVal pKind As String, ByVal pCnRepCenter As String)
+    Private Sub ShowData(ByVal pKind As String, ByVal pCnRepCenter As String, Optional ByVal pRow As ReportRow = 0)
+        Dim DtData As DataTable = (New DBServiceSrv.PopTaxReportDBAccess).PopMonthTaxByKind(pKind, mCnName, pCnRepCenter)
+        Dim r As ReportRow
+        Dim c As ReportColumn
 
+        For r = ReportRow.Row1 To ReportRow.Row8
+            If pRow = 0 OrElse r = pRow Then
+                For c = ReportColumn.Column1 To ReportColumn.Column16
+                    GetCell(r, c).Text = ""
+                Next
+            End If
+        Next
+        For Each dr As DataRow In DtData.Rows
+            If pRow = 0 OrElse dr!RowNo = pRow Then GetCell(dr!RowNo, dr!ColNo).Text = dr!Amount
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The grid's text box at a row and column; its suffix is the column less one.
+    ''' </summary>
+    Private Function GetCell(ByVal pRow As ReportRow, ByVal pColumn As ReportColumn) As TextBox
+        Return Controls("Txt" & Split("FY0405 FY0506 FY0607 FY0708 FY0809 CY910 Total Rebate")(pRow - 1) & "_" & (pColumn - 1))
+    End Function
+
+    ''' <summary>
+    ''' Writes into the Total row the sum of the six year rows in one column; a blank or a non-number
+    ''' counts as 0.
+    ''' </summary>
+    Private Sub SumColumn(ByVal pColumn As ReportColumn)
+        Dim total As Double
+        Dim r As ReportRow
+
+        For r = ReportRow.Row1 To ReportRow.Row6
+            total += Val(GetCell(r, pColumn).Text)
+        Next
+        GetCell(ReportRow.Row7, pColumn).Text = total
+    End Sub
+
+    Private Sub TxtFY0607_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtFY0607_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub TxtFY0708_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtFY0708_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub TxtFY0809_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtFY0405_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtFY0405_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub TxtFY0506_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtFY0506_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub TxtCY910_2_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column3)
+    End Sub
+
+    Private Sub TxtCY910_1_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column2)
+    End Sub
+
+    Private Sub TxtCY910_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub TxtFY0809_0_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+        SumColumn(ReportColumn.Column1)
+    End Sub
+
+    Private Sub RBtn_M1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M1.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row1)
+    End Sub
+
+    Private Sub RBtn_M2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M2.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row2)
+    End Sub
+
+    Private Sub RBtn_M3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M3.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row3)
+    End Sub
+
+    Private Sub RBtn_M4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M4.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row4)
+    End Sub
+
+    Private Sub RBtn_M5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M5.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row5)
+    End Sub
+
+    Private Sub RBtn_M6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_M6.Checked Then ShowData("M", mCnRepCenter, ReportRow.Row6)
+    End Sub
+
+    Private Sub RBtn_F1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F1.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row1)
+    End Sub
+
+    Private Sub RBtn_F2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F2.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row2)
+    End Sub
+
+    Private Sub RBtn_F3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F3.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row3)
+    End Sub
+
+    Private Sub RBtn_F4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F4.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row4)
+    End Sub
+
+    Private Sub RBtn_F5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F5.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row5)
+    End Sub
+
+    Private Sub RBtn_F6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_F6.Checked Then ShowData("F", mCnRepCenter, ReportRow.Row6)
+    End Sub
+
+    Private Sub RBtn_SC1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC1.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row1)
+    End Sub
+
+    Private Sub RBtn_SC2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC2.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row2)
+    End Sub
+
+    Private Sub RBtn_SC3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC3.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row3)
+    End Sub
+
+    Private Sub RBtn_SC4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC4.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row4)
+    End Sub
+
+    Private Sub RBtn_SC5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC5.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row5)
+    End Sub
+
+    Private Sub RBtn_SC6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SC6.Checked Then ShowData("SC", mCnRepCenter, ReportRow.Row6)
+    End Sub
+
+    Private Sub RBtn_SSC1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC1.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row1)
+    End Sub
+
+    Private Sub RBtn_SSC2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC2.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row2)
+    End Sub
+
+    Private Sub RBtn_SSC3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC3.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row3)
+    End Sub
+
+    Private Sub RBtn_SSC4_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC4.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row4)
+    End Sub
+
+    Private Sub RBtn_SSC5_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC5.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row5)
+    End Sub
+
+    Private Sub RBtn_SSC6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If RBtn_SSC6.Checked Then ShowData("SSC", mCnRepCenter, ReportRow.Row6)
+    End Sub
+
+    ''' <summary>
+    ''' Asks for a .csv file, which Excel opens, and writes the grid there; Cancel writes nothing.
+    ''' </summary>
+    Private Sub btn_ExprtExcell_Click(ByVal sender As Object, ByVal e As EventArgs)
+        SaveFileDialog1.Filter = "CSV files (*.csv)|*.csv"
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            mFileName = SaveFileDialog1.FileName
+            ExportGrid(mFileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the grid as shown to pFileName as CSV: a line of the column captions after an empty
+    ''' cell, then each row's caption and cells, every field in double quotes.
+    ''' </summary>
+    Friend Sub ExportGrid(ByVal pFileName As String)
+        Dim rowCaptions() As Label = {Label1, Label2, Label3, Label4, Label5, Label6, Label7, Label8}
+        Dim csv As New System.Text.StringBuilder
+        Dim fields As New List(Of String)
+        Dim r As ReportRow
+        Dim c As ReportColumn
+
+        For r = 0 To ReportRow.Row8
+            fields.Clear()
+            fields.Add(If(r = 0, "", rowCaptions(r - 1).Text))
+            For c = ReportColumn.Column1 To ReportColumn.Column16
+                fields.Add(If(r = 0, Controls("_LabDescTax_" & (c - 1)).Text, GetCell(r, c).Text))
+            Next
+            csv.AppendLine(String.Join(",", fields.Select(Function(f) """" & f.Replace("""", """""") & """")))
+        Next
+        IO.File.WriteAllText(pFileName, csv.ToString(), System.Text.Encoding.UTF8)
     End Sub
 
 End Class
