@@ -90,7 +90,7 @@ Public Class RebateReportFormTests
 
     <Fact>
     Public Sub TypingIntoTheFirstColumnsKeepsTheTotals()
-        AddTax("M", 2, 3, 5)
+        AddTax("M", 6, 3, 5)
         Using form = ShowForm()
             form.TxtFY0405_2.Text = "40"
             Assert.Equal("45", form.TxtTotal_2.Text)
