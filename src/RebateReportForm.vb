@@ -106,8 +106,8 @@ Partial Class RebateReportForm
 
     ''' <summary>
     ''' Runs once when the form loads. The order matters: the connection must be opened before the
-    ''' header query and ShowData, and closed at the end. Any exception is caught below, so the form
-    ''' still opens, but the remaining steps, including DisConnectDbCenter, are skipped.
+    ''' header query and ShowData, and closed at the end. An exception skips the remaining steps and is
+    ''' shown to the user in a message; the connection is closed in either case.
     ''' </summary>
     Private Sub PopTax_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -150,11 +150,12 @@ Partial Class RebateReportForm
             ' The header table is only needed for the labels, so it is released before the
             ' connection closes.
             DtTax.Dispose()
-            'Close Connect 
-            DisConnectDbCenter(DbCenter)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            'Close Connect 
+            DisConnectDbCenter(DbCenter)
         End Try
 
     End Sub

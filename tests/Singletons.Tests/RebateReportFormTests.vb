@@ -54,6 +54,22 @@ Public Class RebateReportFormTests
     End Sub
 
     <Fact>
+    Public Sub LoadFailureIsShownAndClosesTheConnection()
+        Exec("INSERT INTO ReportHeader VALUES (@p0, @p1, NULL)", 10, "Label")
+        Dim message As Form = Nothing
+        Using closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        message = Application.OpenForms.OfType(Of Form).FirstOrDefault(Function(f) TypeOf f IsNot RebateReportForm)
+                                        If message IsNot Nothing Then closer.Stop() : message.Close()
+                                    End Sub
+            Using form = ShowForm()
+                Assert.NotNull(message)
+                Assert.Equal(ConnectionState.Closed, DbCenter.State)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoadWithoutReport10KeepsTheDesignerCaptions()
         Exec("INSERT INTO ReportHeader VALUES (@p0, @p1, @p2)", 11, "Label", "Y")
         Using form = ShowForm()
